@@ -12,7 +12,7 @@ Public Class OpenSongSheet
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
         MainWindow.OpenToolStripMenuItem_Click()
     End Sub
-    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged, ListBox1.SelectedIndexChanged
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         ' ListBox2 holds the file path at the same index as each name in ListBox1, so the two
         ' indexes must stay paired.
         ListBox2.SelectedIndex = ListBox1.SelectedIndex()
@@ -187,6 +187,7 @@ Public Class OpenSongSheet
             Next
 
             Clipboard.Clear()
+        Catch ex As Exception When myStream Is Nothing
         Catch ex As ArgumentNullException
         Catch ex As ArgumentException
             MessageBox.Show("Font type used is not supported", "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
