@@ -17,7 +17,8 @@ Friend Module Ui
 
     Sub Run(ByVal body As Action(Of MainWindow))
         Dim failure As Exception = Nothing
-        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Environment.CurrentDirectory = folder
         Dim thread As New Threading.Thread(
             Sub()
                 Try
@@ -34,6 +35,8 @@ Friend Module Ui
         thread.SetApartmentState(Threading.ApartmentState.STA)
         thread.Start()
         Assert.True(thread.Join(60000), "the test did not end")
+        Environment.CurrentDirectory = Output
+        IO.Directory.Delete(folder, True)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
