@@ -27,8 +27,9 @@ Public Class MainWindow
         _OpenSongSheet.ListBox1.Items.Clear()
         _OpenSongSheet.ListBox2.Items.Clear()
         ' The folder and the file pattern are those of the save dialogs.
-        IO.Directory.CreateDirectory(NewSongSheet.SaveFileDialog1.InitialDirectory)
-        For Each sheet As String In IO.Directory.GetFiles(NewSongSheet.SaveFileDialog1.InitialDirectory, NewSongSheet.SaveFileDialog1.Filter.Split("|"c)(1))
+        Dim dialog As SaveFileDialog = NewSongSheet.SaveFileDialog1
+        IO.Directory.CreateDirectory(dialog.InitialDirectory)
+        For Each sheet As String In IO.Directory.GetFiles(dialog.InitialDirectory, dialog.Filter.Split("|"c)(1))
             _OpenSongSheet.ListBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(sheet))
             _OpenSongSheet.ListBox2.Items.Add(sheet)
         Next

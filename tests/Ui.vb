@@ -50,23 +50,22 @@ Friend Module Ui
     End Sub
 
     ''' <summary>Writes a sheet file into the working folder's "Song Sheets", as the program saves one.</summary>
-    Function WriteSheet(ByVal name As String, ByVal title As String, ByVal chorus As String, ByVal ParamArray verses() As String) As String
+    Sub WriteSheet(ByVal name As String, ByVal title As String, ByVal chorus As String, ByVal ParamArray verses() As String)
         Dim text As String = "<Font>" & FontName & "</Font><FonSize>12</FonSize><ChorReq>" & If(chorus Is Nothing, 0, 1) & "</ChorReq><SubChorReq>0</SubChorReq><Verse>" & verses.Length & "</Verse>" & vbNewLine & "<Tit>" & title & "</Tit>" & vbNewLine
         If chorus IsNot Nothing Then text &= "<Chor>" & chorus & "</Chor>" & vbNewLine
         For i As Integer = 1 To verses.Length
             text &= "<Ver" & i & ">" & verses(i - 1) & "</Ver" & i & ">" & vbNewLine
         Next
-        Return WriteRtf(name, text)
-    End Function
+        WriteRtf(name, text)
+    End Sub
 
-    Function WriteRtf(ByVal name As String, ByVal text As String) As String
+    Sub WriteRtf(ByVal name As String, ByVal text As String)
         Dim path As String = IO.Path.GetFullPath(IO.Path.Combine("Song Sheets", name & SheetExtension))
         IO.Directory.CreateDirectory("Song Sheets")
         Using rtb As New RichTextBox With {.Text = text}
             rtb.SaveFile(path, RichTextBoxStreamType.RichText)
         End Using
-        Return path
-    End Function
+    End Sub
 
     Function ReadRtf(ByVal path As String) As String
         Using rtb As New RichTextBox
