@@ -12,6 +12,13 @@ Public Class MainWindow
     ''' </summary>
     Public PBstep As Double
 
+    ''' <summary>
+    ''' Makes the save dialogs' folder before either dialog opens, so that they open in it.
+    ''' </summary>
+    Private Sub MainWindow_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        IO.Directory.CreateDirectory(NewSongSheet.SaveFileDialog1.InitialDirectory)
+    End Sub
+
     Private Sub NewSongSheetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewSongSheetToolStripMenuItem.Click
         ' NewSongSheet adds its steps to the bar and leaves it at 100, so each sheet starts from 0.
         ToolStripProgressBar1.Value = 0
@@ -28,7 +35,6 @@ Public Class MainWindow
         _OpenSongSheet.ListBox2.Items.Clear()
         ' The folder and the file pattern are those of the save dialogs.
         Dim dialog As SaveFileDialog = NewSongSheet.SaveFileDialog1
-        IO.Directory.CreateDirectory(dialog.InitialDirectory)
         For Each sheet As String In IO.Directory.GetFiles(dialog.InitialDirectory, dialog.Filter.Split("|"c)(1))
             _OpenSongSheet.ListBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(sheet))
             _OpenSongSheet.ListBox2.Items.Add(sheet)

@@ -21,7 +21,6 @@ Public Class NewSongSheetTests
                 sheet.ToolStripComboBox2.SelectedItem = "16"
                 Assert.Equal(16, panel("VersesRTB3").Font.Size)
                 Assert.Equal(15, panel("TitleRTB").Font.Size)
-                IO.Directory.CreateDirectory("Song Sheets")
                 sheet.SaveFileDialog1.FileName = IO.Path.GetFullPath("Song Sheets/Mine" & SheetExtension())
                 sheet.SaveToolStripButton.PerformClick()
                 Assert.Equal({"Saved Successfully"}, dialogs.Said)

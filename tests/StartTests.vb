@@ -7,6 +7,7 @@ Public Class StartTests
                 Assert.Equal("DalreLia", main.Text)
                 Assert.False(main.SlideShowToolStripMenuItem.Enabled)
                 Assert.False(main.ToolStripButton1.Enabled)
+                Assert.True(IO.Directory.Exists("Song Sheets"))
                 main.NewSongSheetToolStripMenuItem.PerformClick()
                 main.OpenSongSheetToolStripMenuItem.PerformClick()
                 main.HelpToolStripMenuItem.PerformClick()
@@ -14,7 +15,6 @@ Public Class StartTests
                 Assert.True(Forms.NewSongSheet.Visible)
                 Assert.True(main._OpenSongSheet.Visible)
                 Assert.True(Forms.HelpFile.Visible)
-                Assert.True(IO.Directory.Exists("Song Sheets"))
             End Sub)
     End Sub
 End Class
