@@ -61,7 +61,6 @@ Friend Module Ui
 
     Sub WriteRtf(ByVal name As String, ByVal text As String)
         Dim path As String = IO.Path.GetFullPath(IO.Path.Combine("Song Sheets", name & SheetExtension))
-        IO.Directory.CreateDirectory("Song Sheets")
         Using rtb As New RichTextBox With {.Text = text}
             rtb.SaveFile(path, RichTextBoxStreamType.RichText)
         End Using
