@@ -228,7 +228,7 @@ Public Class NewSongSheet
         Else
             Try
                 ' Accepts 1 to 50. Non-numeric text throws in the conversion, and the catch shows
-                ' the message.
+                ' the message and turns the button off.
                 If TextBox3.Text > 0 And CInt(TextBox3.Text) < 51 Then
                     Button1.Enabled = True
                 Else
@@ -236,6 +236,7 @@ Public Class NewSongSheet
                 End If
             Catch ex As Exception
                 MessageBox.Show("Enter only numerical value between 1 and 50", "Chorus Number Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Button1.Enabled = False
             End Try
         End If
     End Sub

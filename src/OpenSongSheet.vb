@@ -17,10 +17,13 @@ Public Class OpenSongSheet
         ' indexes must stay paired.
         ListBox2.SelectedIndex = ListBox1.SelectedIndex()
         RichTextBox1.Clear()
-        Panel1.Controls.Clear()
+        Do While Panel1.Controls.Count > 0
+            Panel1.Controls(0).Dispose()
+        Loop
         y = 0
         ' The selected ListBox2 item is used as the file path for LoadFile.
         Dim myStream As String = ListBox2.SelectedItem
+        Dim UserClipboard As String = Clipboard.GetText
         Try
             RichTextBox1.LoadFile(myStream, RichTextBoxStreamType.RichText)
             Dim PosFont, PosFontstart, PosFontFin, PosFontEnd, PosFonSize, PosFonSizestart, PosFonSizeFin, PosFonSizeEnd As Integer
@@ -33,10 +36,12 @@ Public Class OpenSongSheet
             RichTextBox1.SelectionLength = PosFontFin - PosFontstart - 6
             ' Cut removes only the text between the tags and leaves the empty tags in place. Each
             ' value reaches the form through the system clipboard, so it must be read before the
-            ' next Cut.
+            ' next Cut. The user's own clipboard text is put back in Finally.
             RichTextBox1.Cut()
             ' FName is read back from the combo's selection rather than taken straight from the
-            ' file.
+            ' file. The selection is cleared first, so a font that is not installed gives no name
+            ' rather than the last sheet's.
+            ToolStripComboBox1.SelectedItem = Nothing
             ToolStripComboBox1.SelectedItem = Clipboard.GetText
             FName = ToolStripComboBox1.SelectedItem
             Clipboard.Clear()
@@ -91,6 +96,8 @@ Public Class OpenSongSheet
             ' chorus block, any other number skips it, and non-numeric text throws and reaches the
             ' general Catch.
             If Clipboard.GetText = 1 Then
+                ' An empty chorus cuts nothing, so the flag must not be left to be read as its text.
+                Clipboard.Clear()
                 Dim lbl11 As New Label
                 Dim txt22 As New RichTextBox
                 With lbl11
@@ -130,6 +137,7 @@ Public Class OpenSongSheet
             RichTextBox1.SelectionLength = PosSubChorusEnd - PosSubChorusstart - 12
             RichTextBox1.Cut()
             If Clipboard.GetText = 1 Then
+                Clipboard.Clear()
                 Dim lbl11 As Control = New Label
                 Dim txt22 As Control = New RichTextBox
                 With lbl11
@@ -179,8 +187,9 @@ Public Class OpenSongSheet
             End With
             y = y + 30
             Panel1.Controls.Add(lbl1)
-            ' When the loop ends, VersCount equals TotVerse, and the status text in Timer1_Tick
-            ' shows that number.
+            ' When the loop ends, VersCount equals TotVerse, or 0 when there are no verses, and the
+            ' status text in Timer1_Tick shows that number.
+            VersCount = 0
             For i = 1 To TotVerse
                 VersCount = i
                 AddControls()
@@ -198,6 +207,8 @@ Public Class OpenSongSheet
             MessageBox.Show("It seems the song file is not related to this software or it is corrupted." & vbCrLf & "Song files created or edited using this software alone can be opened", "File Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ListBox2.Items.Remove(ListBox2.SelectedItem)
             ListBox1.Items.Remove(ListBox1.SelectedItem)
+        Finally
+            If UserClipboard <> "" Then Clipboard.SetText(UserClipboard)
         End Try
     End Sub
     Sub AddControls()

@@ -9,10 +9,10 @@ Public Class editSongSheet
     Dim TotVerse As Integer
 
     ''' <summary>
-    ''' This handles both lists. ListBox1 shows the sheet name and ListBox2 holds the file path at
-    ''' the same index, so the two are aligned before the path is read.
+    ''' ListBox1 shows the sheet name and ListBox2 holds the file path at the same index, so the two
+    ''' are aligned before the path is read.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged, ListBox2.SelectedIndexChanged
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ListBox2.SelectedIndex = ListBox1.SelectedIndex
 
         RichTextBox1.Clear()
@@ -36,11 +36,12 @@ Public Class editSongSheet
         Dim PVerseEnd As Integer
         Dim PSubChorReqBegin As Integer
         Dim PSubChorReqEnd As Integer
+        Dim UserClipboard As String = Clipboard.GetText()
 
         Try
             ' The file's plain text is a run of tag pairs. Each field is read by finding its tags,
             ' cutting the text between them and reading it back from the system clipboard, so
-            ' whatever the user had copied is replaced and then cleared.
+            ' whatever text the user had copied is put back in Finally.
             RichTextBox1.LoadFile(path, RichTextBoxStreamType.RichText)
 
             PFontBegin = InStr(RichTextBox1.Text, "<Font>")
@@ -111,6 +112,8 @@ Public Class editSongSheet
             ' the general Catch, which drops the entry. When the flag is anything other than 1, no
             ' chorus box is made.
             If Clipboard.GetText() = 1 Then
+                ' An empty chorus cuts nothing, so the flag must not be left to be read as its text.
+                Clipboard.Clear()
                 Dim ChorusLabel As New Label() With _
                     {
                         .Location = New Point(0, y),
@@ -149,6 +152,7 @@ Public Class editSongSheet
             CB2State = Clipboard.GetText()
 
             If Clipboard.GetText() = 1 Then
+                Clipboard.Clear()
 
                 Dim SubChorusLabel As New Label() With _
                     {
@@ -210,11 +214,13 @@ Public Class editSongSheet
             Next
 
             Clipboard.Clear()
-        Catch ex As ArgumentNullException
+        Catch ex As Exception When path Is Nothing
         Catch ex As Exception
             MessageBox.Show("It seems the song file is not related to this software or it is corrupted." & vbNewLine & "Song files created or edited using this software alone can be opened", "File Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ListBox2.Items.Remove(ListBox2.SelectedItem)
             ListBox1.Items.Remove(ListBox1.SelectedItem)
+        Finally
+            If UserClipboard <> "" Then Clipboard.SetText(UserClipboard)
         End Try
 
 
@@ -420,20 +426,19 @@ Public Class editSongSheet
     End Sub
 
     Private Sub PasteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripButton.Click
-        ' The focused control must be a RichTextBox; any other active control makes the cast
-        ' throw.
-        Dim activeRTB As RichTextBox = CType(Me.ActiveControl, RichTextBox)
-        activeRTB.Paste()
+        ' Only a focused RichTextBox takes part; with any other active control nothing happens.
+        Dim activeRTB As RichTextBox = TryCast(Me.ActiveControl, RichTextBox)
+        If activeRTB IsNot Nothing Then activeRTB.Paste()
     End Sub
 
     Private Sub CopyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton.Click
-        Dim activeRTB As RichTextBox = CType(Me.ActiveControl, RichTextBox)
-        activeRTB.Copy()
+        Dim activeRTB As RichTextBox = TryCast(Me.ActiveControl, RichTextBox)
+        If activeRTB IsNot Nothing Then activeRTB.Copy()
     End Sub
 
     Private Sub CutToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton.Click
-        Dim activeRTB As RichTextBox = CType(Me.ActiveControl, RichTextBox)
-        activeRTB.Cut()
+        Dim activeRTB As RichTextBox = TryCast(Me.ActiveControl, RichTextBox)
+        If activeRTB IsNot Nothing Then activeRTB.Cut()
     End Sub
 
     Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.Click

@@ -45,7 +45,9 @@ Public Class NewSongSheetTests
                 Dim dialogs As New Dialogs
                 main.NewSongSheetToolStripMenuItem.PerformClick()
                 Dim sheet As NewSongSheet = Forms.NewSongSheet
-                sheet.TextBox3.Text = "x"
+                sheet.TextBox3.Text = "5"
+                Assert.True(sheet.Button1.Enabled)
+                sheet.TextBox3.Text = "5x"
                 Pump()
                 Assert.Equal({"Enter only numerical value between 1 and 50"}, dialogs.Said)
                 Assert.False(sheet.Button1.Enabled)

@@ -8,7 +8,9 @@ Public Class OpenSongSheetTests
                 main.OpenSongSheetToolStripMenuItem.PerformClick()
                 Dim list As OpenSongSheet = main._OpenSongSheet
                 Assert.Equal({"Amazing", "Plain"}, list.ListBox1.Items.Cast(Of String).OrderBy(Function(name) name))
+                Clipboard.SetText("Copied elsewhere")
                 list.ListBox1.SelectedItem = "Amazing"
+                Assert.Equal("Copied elsewhere", Clipboard.GetText())
                 Dim panel As Control.ControlCollection = list.Panel1.Controls
                 Assert.Equal("Amazing Title", panel("TitleRTB").Text)
                 Assert.Equal("The chorus", panel("ChorusRTB").Text)

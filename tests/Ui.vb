@@ -33,6 +33,7 @@ Friend Module Ui
                 End Try
             End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
         Assert.True(thread.Join(60000), "the test did not end")
         Environment.CurrentDirectory = Output
