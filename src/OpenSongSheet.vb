@@ -26,7 +26,7 @@ Public Class OpenSongSheet
         Dim UserClipboard As String = Clipboard.GetText
         Try
             RichTextBox1.LoadFile(myStream, RichTextBoxStreamType.RichText)
-            Dim PosFont, PosFontstart, PosFontFin, PosFontEnd, PosFonSize, PosFonSizestart, PosFonSizeFin, PosFonSizeEnd As Integer
+            Dim PosFontstart, PosFontFin, PosFonSizestart, PosFonSizeFin As Integer
             PosFontstart = InStr(RichTextBox1.Text, "<Font>")
             PosFontFin = InStr(RichTextBox1.Text, "</Font>")
             ' InStr is 1-based and SelectionStart is 0-based, so content starts tag length minus
@@ -74,7 +74,7 @@ Public Class OpenSongSheet
             Panel1.Controls.Add(lbl12)
             Panel1.Controls.Add(txt23)
             ' eof
-            Dim TitPos, TitFirst, TitSec, TitEnd As Integer
+            Dim TitFirst, TitSec As Integer
             TitFirst = InStr(RichTextBox1.Text, "<Tit>")
             TitSec = InStr(RichTextBox1.Text, "</Tit>")
             RichTextBox1.SelectionStart = TitFirst + 4
@@ -86,7 +86,7 @@ Public Class OpenSongSheet
             MyTit.Text = Clipboard.GetText
             MyTit.Font = New System.Drawing.Font(FName, 15)
             Clipboard.Clear()
-            Dim ChorusBool, ChorBoolStart, ChorBoolEnd As Integer
+            Dim ChorBoolStart, ChorBoolEnd As Integer
             ChorBoolStart = InStr(RichTextBox1.Text, "<ChorReq>")
             ChorBoolEnd = InStr(RichTextBox1.Text, "</ChorReq>")
             RichTextBox1.SelectionStart = ChorBoolStart + 8
@@ -116,7 +116,7 @@ Public Class OpenSongSheet
                 y = y + 120
                 Panel1.Controls.Add(lbl11)
                 Panel1.Controls.Add(txt22)
-                Dim ChorPos, ChorstartPos, ChorEndPos As Integer
+                Dim ChorstartPos, ChorEndPos As Integer
                 ChorstartPos = InStr(RichTextBox1.Text, "<Chor>")
                 ChorEndPos = InStr(RichTextBox1.Text, "</Chor>")
                 RichTextBox1.SelectionStart = ChorstartPos + 5
@@ -130,7 +130,7 @@ Public Class OpenSongSheet
             End If
 
 
-            Dim PosSubChorus, PosSubChorusstart, PosSubChorusEnd As Integer
+            Dim PosSubChorusstart, PosSubChorusEnd As Integer
             PosSubChorusstart = InStr(RichTextBox1.Text, "<SubChorReq>")
             PosSubChorusEnd = InStr(RichTextBox1.Text, "</SubChorReq>")
             RichTextBox1.SelectionStart = PosSubChorusstart + 11
@@ -157,7 +157,7 @@ Public Class OpenSongSheet
                 y = y + 120
                 Panel1.Controls.Add(lbl11)
                 Panel1.Controls.Add(txt22)
-                Dim PosSubchor, PosSubchorstart, PosSubchorEnd As Integer
+                Dim PosSubchorstart, PosSubchorEnd As Integer
                 PosSubchorstart = InStr(RichTextBox1.Text, "<SubChor>")
                 PosSubchorEnd = InStr(RichTextBox1.Text, "</SubChor>")
                 RichTextBox1.SelectionStart = PosSubchorstart + 8
@@ -170,7 +170,7 @@ Public Class OpenSongSheet
             End If
 
 
-            Dim PosiInitial, PosiFirst, PosiSec, PosiEnd As Integer
+            Dim PosiFirst, PosiSec As Integer
             PosiFirst = InStr(RichTextBox1.Text, "<Verse>")
             PosiSec = InStr(RichTextBox1.Text, "</Verse>")
             RichTextBox1.SelectionStart = PosiFirst + 6
@@ -233,7 +233,7 @@ Public Class OpenSongSheet
         ' A label's default width reaches past x 60, so the box is brought in front of its label.
         txt.BringToFront()
         If VersCount < 10 Then
-            Dim lenVer, lenVerStart, SubVer, SubVerStart As Integer
+            Dim lenVerStart, SubVerStart As Integer
             lenVerStart = InStr(RichTextBox1.Text, "<Ver" & VersCount & ">")
             SubVerStart = InStr(RichTextBox1.Text, "</Ver" & VersCount & ">")
             ' A one-digit verse number makes a six-character tag such as "<Ver3>", so the content
@@ -242,7 +242,7 @@ Public Class OpenSongSheet
             RichTextBox1.SelectionLength = SubVerStart - lenVerStart - 6
             RichTextBox1.Cut()
         Else
-            Dim lenVer, lenVerStart, SubVer, SubVerStart As Integer
+            Dim lenVerStart, SubVerStart As Integer
             lenVerStart = InStr(RichTextBox1.Text, "<Ver" & VersCount & ">")
             SubVerStart = InStr(RichTextBox1.Text, "</Ver" & VersCount & ">")
             ' Verse 10 and above have seven-character tags such as "<Ver12>", which shifts the
