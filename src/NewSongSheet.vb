@@ -22,12 +22,8 @@ Public Class NewSongSheet
     Dim TVC As Integer
 #Region "Designer"
     Private Sub NewSongSheet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim fc As InstalledFontCollection
-        fc = New InstalledFontCollection()
-        Dim fonts() As FontFamily
-        fonts = fc.Families
-        Dim ff As FontFamily
-        For Each ff In fonts
+        Dim fc As New InstalledFontCollection()
+        For Each ff As FontFamily In fc.Families
             ToolStripComboBox1.Items.Add(ff.Name)
         Next
         AcceptButton = Button1

@@ -267,12 +267,10 @@ Public Class OpenSongSheet
     ''' The font combo lists installed family names, and a stored font is matched against these.
     ''' </summary>
     Private Sub OpenSongSheet_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim tFonts As System.Drawing.Text.InstalledFontCollection = New System.Drawing.Text.InstalledFontCollection
-        Dim tFonts1 As System.Drawing.FontFamily() = tFonts.Families
-        Dim tFont As System.Drawing.FontFamily
-        For Each tFont In tFonts1
+        Dim tFonts As New System.Drawing.Text.InstalledFontCollection
+        For Each tFont As FontFamily In tFonts.Families
             ToolStripComboBox1.Items.Add(tFont.Name)
-        Next tFont
+        Next
     End Sub
     Private Sub ToolStripButton1_Click() Handles ToolStripButton1.Click
         Try
