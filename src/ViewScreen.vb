@@ -167,7 +167,7 @@ Public Class ViewScreen
         End With
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles IncVer.Click
+    Private Sub IncVer_Click(sender As Object, e As EventArgs) Handles IncVer.Click
         DecVer.Enabled = True
         Try
             ' Steps forward and keeps the arrow on unless the new verse is the last, e.g. count 4:
@@ -195,7 +195,7 @@ Public Class ViewScreen
         End Try
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles DecVer.Click
+    Private Sub DecVer_Click(sender As Object, e As EventArgs) Handles DecVer.Click
         Try
             ' From 2 the step lands on verse 1, so the back arrow turns off.
             If TextBox1.Text > 2 Then
@@ -221,7 +221,7 @@ Public Class ViewScreen
         End Try
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         TableLayoutPanel5.Enabled = True
         ' Arrow states are polled only once verses have been shown.
         Timer3.Enabled = True

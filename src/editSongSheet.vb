@@ -282,7 +282,7 @@ Public Class editSongSheet
     ''' Copies the main window's selected name and path into the two hidden lists. Setting
     ''' ListBox1.SelectedItem triggers the loading handler.
     ''' </summary>
-    Private Sub OpenSongSheet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub editSongSheet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Edit Song Sheet : Now editing " & MainWindow._OpenSongSheet.ListBox1.SelectedItem & " Song Sheet"
         Dim installedFontCollection As New System.Drawing.Text.InstalledFontCollection
         For Each family As FontFamily In installedFontCollection.Families
