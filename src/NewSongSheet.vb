@@ -37,7 +37,7 @@ Public Class NewSongSheet
             For VerseCount = 1 To TVC
                 ModVerseRTBControls()
             Next
-            ModChorussRTBControls()
+            ModChorusRTBControls()
         Catch ex As Exception
             MessageBox.Show("Font type not supported", "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             SaveToolStripButton.Enabled = False
@@ -49,7 +49,7 @@ Public Class NewSongSheet
         For VerseCount = 1 To TVC
             ModVerseRTBControls()
         Next
-        ModChorussRTBControls()
+        ModChorusRTBControls()
     End Sub
     Private Sub ModVerseRTBControls()
         Dim Rtb As RichTextBox
@@ -57,7 +57,7 @@ Public Class NewSongSheet
         Rtb = CType(Panel2.Controls.Item("VersesRTB" & VerseCount), RichTextBox)
         Rtb.Font = New Font(FName, FSize)
     End Sub
-    Private Sub ModChorussRTBControls()
+    Private Sub ModChorusRTBControls()
         ' Each part has its own Try. A missing box makes Item return Nothing and the Font
         ' assignment throw, and that must not stop the remaining parts.
         Try

@@ -307,7 +307,7 @@ Public Class editSongSheet
                 VerseCount = i
                 ModVerseRTBControls()
             Next
-            ModChorussRTBControls()
+            ModChorusRTBControls()
 
         Catch ex As Exception
 
@@ -320,7 +320,7 @@ Public Class editSongSheet
             VerseCount = i
             ModVerseRTBControls()
         Next
-        ModChorussRTBControls()
+        ModChorusRTBControls()
 
     End Sub
 
@@ -340,7 +340,7 @@ Public Class editSongSheet
 
     End Sub
 
-    Private Sub ModChorussRTBControls()
+    Private Sub ModChorusRTBControls()
         Try
             SaveToolStripButton.Enabled = True
             Dim rtb As RichTextBox = CType(Panel1.Controls("ChorusRTB"), RichTextBox)
