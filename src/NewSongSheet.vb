@@ -91,8 +91,8 @@ Public Class NewSongSheet
         MainWindow.PBstep = ((100 / CInt(TextBox3.Text)) - 0.5)
         MainWindow.TSSL6.Text = "Generating Chorus'... "
         TVC = TextBox3.Text
-        Dim Dlb As New Windows.Forms.Label
-        With Dlb
+        Dim TitleLb As New Windows.Forms.Label
+        With TitleLb
             .Location = New Point(10, y)
             .Text = "Title :"
             .Font = New Font("Microsoft Sans Serif", 13)
@@ -102,8 +102,8 @@ Public Class NewSongSheet
         ' Each label sits at y and its box 30 below. From y = 10, the title box is at 40 and the
         ' next part starts at 90.
         y = y + 30
-        Dim Dragon As New RichTextBox
-        With Dragon
+        Dim TitleRtb As New RichTextBox
+        With TitleRtb
             .Name = "TitleRTB"
             .Location = New Point(70, y)
             .Height = 30
@@ -113,8 +113,8 @@ Public Class NewSongSheet
 
         End With
         y = y + 50
-        Panel2.Controls.Add(Dlb)
-        Panel2.Controls.Add(Dragon)
+        Panel2.Controls.Add(TitleLb)
+        Panel2.Controls.Add(TitleRtb)
         If CheckBox1.Checked = True Then
             Dim Lb As New Windows.Forms.Label
             With Lb
@@ -162,14 +162,14 @@ Public Class NewSongSheet
             Panel2.Controls.Add(Lb)
             Panel2.Controls.Add(Rtb)
         End If
-        Dim Llb As New Windows.Forms.Label
-        With Llb
+        Dim VersesLb As New Windows.Forms.Label
+        With VersesLb
             .Location = New Point(10, y)
             .Text = "Verses :"
             .Font = New Font("Microsoft Sans Serif", 13)
         End With
         y = y + 30
-        Panel2.Controls.Add(Llb)
+        Panel2.Controls.Add(VersesLb)
         For VerseCount = 1 To TextBox3.Text
             AddControls()
         Next

@@ -22,10 +22,10 @@ Public Class OpenSongSheet
         Loop
         y = 0
         ' The selected ListBox2 item is used as the file path for LoadFile.
-        Dim myStream As String = ListBox2.SelectedItem
+        Dim path As String = ListBox2.SelectedItem
         Dim UserClipboard As String = Clipboard.GetText
         Try
-            RichTextBox1.LoadFile(myStream, RichTextBoxStreamType.RichText)
+            RichTextBox1.LoadFile(path, RichTextBoxStreamType.RichText)
             Dim PosFontstart, PosFontFin, PosFonSizestart, PosFonSizeFin As Integer
             PosFontstart = InStr(RichTextBox1.Text, "<Font>")
             PosFontFin = InStr(RichTextBox1.Text, "</Font>")
@@ -54,15 +54,15 @@ Public Class OpenSongSheet
             FSize = ToolStripComboBox2.SelectedItem
             Clipboard.Clear()
             ' nxt bloc to add title label
-            Dim lbl12 As Control = New Label
-            Dim txt23 As Control = New RichTextBox
-            With lbl12
+            Dim TitleLabel As Control = New Label
+            Dim TitleRTB As Control = New RichTextBox
+            With TitleLabel
                 .Location = New Point(0, y)
                 .Text = "Title :"
                 .Font = New Font("Microsoft Sans Serif", 13)
             End With
             y = y + 30
-            With txt23
+            With TitleRTB
                 .Name = "TitleRTB"
                 .Location = New Point(60, y)
                 .Height = 30
@@ -71,8 +71,8 @@ Public Class OpenSongSheet
             y = y + 50
 
 
-            Panel1.Controls.Add(lbl12)
-            Panel1.Controls.Add(txt23)
+            Panel1.Controls.Add(TitleLabel)
+            Panel1.Controls.Add(TitleRTB)
             ' eof
             Dim TitFirst, TitSec As Integer
             TitFirst = InStr(RichTextBox1.Text, "<Tit>")
@@ -98,15 +98,15 @@ Public Class OpenSongSheet
             If Clipboard.GetText = 1 Then
                 ' An empty chorus cuts nothing, so the flag must not be left to be read as its text.
                 Clipboard.Clear()
-                Dim lbl11 As New Label
-                Dim txt22 As New RichTextBox
-                With lbl11
+                Dim ChorusLabel As New Label
+                Dim ChorusRTB As New RichTextBox
+                With ChorusLabel
                     .Location = New Point(0, y)
                     .Text = "Chorus :"
                     .Font = New Font("Microsoft Sans Serif", 13)
                 End With
                 y = y + 30
-                With txt22
+                With ChorusRTB
                     .Name = "ChorusRTB"
                     .Location = New Point(60, y)
                     .Height = 100
@@ -114,8 +114,8 @@ Public Class OpenSongSheet
                     .Font = New Font(FName, FSize)
                 End With
                 y = y + 120
-                Panel1.Controls.Add(lbl11)
-                Panel1.Controls.Add(txt22)
+                Panel1.Controls.Add(ChorusLabel)
+                Panel1.Controls.Add(ChorusRTB)
                 Dim ChorstartPos, ChorEndPos As Integer
                 ChorstartPos = InStr(RichTextBox1.Text, "<Chor>")
                 ChorEndPos = InStr(RichTextBox1.Text, "</Chor>")
@@ -138,16 +138,16 @@ Public Class OpenSongSheet
             RichTextBox1.Cut()
             If Clipboard.GetText = 1 Then
                 Clipboard.Clear()
-                Dim lbl11 As Control = New Label
-                Dim txt22 As Control = New RichTextBox
-                With lbl11
+                Dim SubChorusLabel As Control = New Label
+                Dim SubChorusRTB As Control = New RichTextBox
+                With SubChorusLabel
                     .Location = New Point(0, y)
                     .Text = "Sub-Chorus :"
                     .Width = 200
                     .Font = New Font("Microsoft Sans Serif", 13)
                 End With
                 y = y + 30
-                With txt22
+                With SubChorusRTB
                     .Name = "SubChorusRTB"
                     .Location = New Point(60, y)
                     .Height = 100
@@ -155,8 +155,8 @@ Public Class OpenSongSheet
                     .Font = New Font(FName, FSize)
                 End With
                 y = y + 120
-                Panel1.Controls.Add(lbl11)
-                Panel1.Controls.Add(txt22)
+                Panel1.Controls.Add(SubChorusLabel)
+                Panel1.Controls.Add(SubChorusRTB)
                 Dim PosSubchorstart, PosSubchorEnd As Integer
                 PosSubchorstart = InStr(RichTextBox1.Text, "<SubChor>")
                 PosSubchorEnd = InStr(RichTextBox1.Text, "</SubChor>")
@@ -179,14 +179,14 @@ Public Class OpenSongSheet
             ' The verse count is converted from text. A count of 0 adds the "Verses :" label but
             ' runs no verse blocks.
             TotVerse = Clipboard.GetText
-            Dim lbl1 As New Label
-            With lbl1
+            Dim VersesLabel As New Label
+            With VersesLabel
                 .Location = New Point(0, y)
                 .Text = "Verses :"
                 .Font = New Font("Microsoft Sans Serif", 13)
             End With
             y = y + 30
-            Panel1.Controls.Add(lbl1)
+            Panel1.Controls.Add(VersesLabel)
             ' When the loop ends, VersCount equals TotVerse, or 0 when there are no verses, and the
             ' status text in Timer1_Tick shows that number.
             VersCount = 0
@@ -196,7 +196,7 @@ Public Class OpenSongSheet
             Next
 
             Clipboard.Clear()
-        Catch ex As Exception When myStream Is Nothing
+        Catch ex As Exception When path Is Nothing
         Catch ex As ArgumentNullException
         Catch ex As ArgumentException
             MessageBox.Show("Font type used is not supported", "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

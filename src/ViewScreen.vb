@@ -14,7 +14,7 @@ Public Class ViewScreen
     ''' <summary>
     ''' True while the song list is fully out; set only when a slide finishes.
     ''' </summary>
-    Dim PB As Boolean
+    Dim ListOut As Boolean
     Dim FontSizes As Integer
 
     Private Sub ViewScreen_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -34,8 +34,8 @@ Public Class ViewScreen
         TableLayoutPanel3.Height = maxheight - 100
         TableLayoutPanel3.Width = maxwidth - 280
         TableLayoutPanel4.Height = maxheight - 40
-        For Each stramline As String In My.Forms.MainWindow._OpenSongSheet.ListBox1.Items
-            ListBox1.Items.Add(stramline)
+        For Each songName As String In My.Forms.MainWindow._OpenSongSheet.ListBox1.Items
+            ListBox1.Items.Add(songName)
         Next
         ' Must follow the item copy; setting the selection raises SelectedIndexChanged, which
         ' fills the title and buttons for the first display.
@@ -47,7 +47,7 @@ Public Class ViewScreen
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If PB = True Then
+        If ListOut = True Then
             Timer2.Enabled = True
         Else
             Timer1.Enabled = True
@@ -58,7 +58,7 @@ Public Class ViewScreen
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         If x = 0 Then
             Timer1.Enabled = False
-            PB = True
+            ListOut = True
         Else
             x += 10
             ListBox1.Location = New Point(x, 40)
@@ -69,7 +69,7 @@ Public Class ViewScreen
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         If x = -120 Then
             Timer2.Enabled = False
-            PB = False
+            ListOut = False
         Else
             x -= 10
             ListBox1.Location = New Point(x, 40)
@@ -79,7 +79,7 @@ Public Class ViewScreen
 
     Private Sub ListBox1_MouseEnter(sender As Object, e As EventArgs) Handles ListBox1.MouseEnter
         ' Only starts sliding out when the list is not already out.
-        If PB = True Then
+        If ListOut = True Then
         Else
             Timer1.Enabled = True
         End If

@@ -416,8 +416,8 @@ Public Class editSongSheet
     ''' Reads VerseCount, which the caller sets before each call.
     ''' </summary>
     Private Sub SaveVerse()
-        Dim versergesaving As RichTextBox = CType(Panel1.Controls("VersesRTB" & VerseCount), RichTextBox)
-        RTB4Saving.Text = RTB4Saving.Text & "<Ver" & VerseCount & ">" & versergesaving.Text & "</Ver" & VerseCount & ">" & vbNewLine
+        Dim versertb As RichTextBox = CType(Panel1.Controls("VersesRTB" & VerseCount), RichTextBox)
+        RTB4Saving.Text = RTB4Saving.Text & "<Ver" & VerseCount & ">" & versertb.Text & "</Ver" & VerseCount & ">" & vbNewLine
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
